@@ -1,0 +1,173 @@
+Public Class Addition14
+    Dim MyRand As New Random
+    Dim Random As Integer
+
+    Private Sub Addition14_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' With an empty user name the label keeps its designer text.
+        If Login.txtUserName.Text <> "" Then
+            UserNameLoggedInLabel.Text = Login.txtUserName.Text
+        End If
+        Me.WindowState = FormWindowState.Maximized
+        StartButton.Enabled = True
+        ButtonNext.Enabled = False
+
+
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+
+
+        Addition3.Hide()
+        Addition4.Hide()
+
+        Addition5.Hide()
+        Addition6.Hide()
+        Addition7.Hide()
+        Addition8.Hide()
+        Addition9.Hide()
+        Addition10.Hide()
+        Addition11.Hide()
+        Addition12.Hide()
+        Addition13.Hide()
+        Addition15.Hide()
+        Addition16.Hide()
+        Addition17.Hide()
+        Addition18.Hide()
+        Addition19.Hide()
+        Addition20.Hide()
+
+        Addition21.Hide()
+        Addition22.Hide()
+        Addition23.Hide()
+        Addition24.Hide()
+        Addition25.Hide()
+        Addition26.Hide()
+        Addition27.Hide()
+        Addition28.Hide()
+        Addition29.Hide()
+        Addition30.Hide()
+        Addition31.Hide()
+        Addition32.Hide()
+        Addition33.Hide()
+        Addition40.Hide()
+        Addition50.Hide()
+        Addition60.Hide()
+        Addition70.Hide()
+        Addition80.Hide()
+        Addition90.Hide()
+        Addition100.Hide()
+        Addition110.Hide()
+        Addition120.Hide()
+        Addition1000.Hide()
+        Addition2000.Hide()
+        Addition3000.Hide()
+        Addition4000.Hide()
+
+
+    End Sub
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' The timer ticks every 1000 ms, so the default "90" gives 90 seconds.
+        TimerTextBox1.Text = TimerTextBox1.Text - 1
+
+        If TimerTextBox1.Text = "0" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+            MsgBox("Sorry you run out of time")
+        End If
+
+    End Sub
+
+    Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
+        StartButton.Enabled = False
+        ' The check is an exact text match, so an answer typed with a space or a leading zero
+        ' counts as wrong.
+        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+            ' The label text is converted to a number, so "4" plus 1 shows "5".
+            IAmScore.Text = IAmScore.Text + 1
+        Else
+            IncorrectAnswers.Text = IncorrectAnswers.Text + 1
+            ' WaitToComplete blocks the form until the sound ends, so further clicks wait for it.
+            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+
+        End If
+        ' Each wrong answer reveals one more cross, and earlier crosses stay shown, so the count
+        ' of crosses matches the count of mistakes.
+        If IncorrectAnswers.Text = "1" Then
+            Label9.Show()
+
+        End If
+
+        If IncorrectAnswers.Text = "2" Then
+            Label10.Show()
+
+        End If
+
+        If IncorrectAnswers.Text = "3" Then
+            Label11.Show()
+
+        End If
+
+        If IncorrectAnswers.Text = "4" Then
+            Label12.Show()
+
+        End If
+        ' The fifth mistake stops the timer and leaves this level.
+        If IncorrectAnswers.Text = "5" Then
+            Label13.Show()
+            Timer1.Stop()
+            PracticeMakesPerfect.Show()
+            Me.Hide()
+
+        End If
+
+        ' The level ends only when the score text is exactly "20".
+        If IAmScore.Text = "20" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+            StartButton.Enabled = False
+            MsgBox("Level complete please go to next level")
+            Addition15.Show()
+            Me.Hide()
+
+        End If
+        CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
+        ' Next(0, 14) returns 0 to 13.
+        Label1.Text = MyRand.Next(0, 14).ToString
+        Label3.Text = MyRand.Next(0, 14).ToString
+        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        UserAnswerTextBox.Text = ""
+    End Sub
+
+    Private Sub StartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton.Click
+        Multiplication.Close()
+        TimerTextBox1.Enabled = False
+        Timer1.Start()
+        ButtonNext.Enabled = True
+        StartButton.Enabled = False
+        Label1.Text = MyRand.Next(0, 14).ToString
+        Label3.Text = MyRand.Next(0, 14).ToString
+        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+
+    End Sub
+
+    
+
+    ''' <summary>
+    ''' Reset keeps the current numbers, and Start must be pressed again to resume.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        IAmScore.Text = "0"
+        IncorrectAnswers.Text = "0"
+        TimerTextBox1.Text = "90"
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+        StartButton.Enabled = True
+        ButtonNext.Enabled = False
+        Timer1.Stop()
+    End Sub
+End Class

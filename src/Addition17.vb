@@ -1,0 +1,181 @@
+Public Class Addition17
+
+    ''' <summary>
+    ''' One Random reused for every question so successive draws differ.
+    ''' </summary>
+    Dim MyRand As New Random
+    Dim Random As Integer
+
+    Private Sub Addition17_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If Login.txtUserName.Text <> "" Then
+            UserNameLoggedInLabel.Text = Login.txtUserName.Text
+        End If
+
+        Me.WindowState = FormWindowState.Maximized
+
+        StartButton.Enabled = True
+        ButtonNext.Enabled = False
+
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+
+        ' Level earlier
+        Addition3.Hide()
+        Addition4.Hide()
+        Addition5.Hide()
+        Addition6.Hide()
+        Addition7.Hide()
+        Addition8.Hide()
+        Addition9.Hide()
+        Addition10.Hide()
+        Addition11.Hide()
+        Addition12.Hide()
+        Addition13.Hide()
+        Addition14.Hide()
+        Addition15.Hide()
+        Addition16.Hide()
+
+        Addition18.Hide()
+        Addition19.Hide()
+        Addition20.Hide()
+        Addition21.Hide()
+        Addition22.Hide()
+        Addition23.Hide()
+        Addition24.Hide()
+        Addition25.Hide()
+        Addition26.Hide()
+        Addition27.Hide()
+        Addition28.Hide()
+        Addition29.Hide()
+        Addition30.Hide()
+        Addition31.Hide()
+        Addition32.Hide()
+        Addition33.Hide()
+        ' next Levels
+        Addition40.Hide()
+        Addition50.Hide()
+        Addition60.Hide()
+        Addition70.Hide()
+        Addition80.Hide()
+        Addition90.Hide()
+        Addition100.Hide()
+        Addition110.Hide()
+        Addition120.Hide()
+
+        Addition1000.Hide()
+        Addition2000.Hide()
+        Addition3000.Hide()
+        Addition4000.Hide()
+
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' The text is converted to a number, decremented and written back, so "90" becomes "89".
+        ' The timer stops only when the text reads exactly "0".
+        TimerTextBox1.Text = TimerTextBox1.Text - 1
+
+        If TimerTextBox1.Text = "0" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+            MsgBox("Sorry you run out of time")
+        End If
+    End Sub
+    Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
+
+        StartButton.Enabled = False
+
+        ' Answers are compared as text, so " 7", "07" or an empty box count as wrong.
+        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+            IAmScore.Text = IAmScore.Text + 1
+        Else
+            IncorrectAnswers.Text = IncorrectAnswers.Text() + 1
+            ' WaitToComplete blocks the form until the beep finishes.
+            My.Computer.Audio.Play _
+                (My.Resources.Resources1.Randomize24, _
+                 AudioPlayMode.WaitToComplete)
+        End If
+
+        If IncorrectAnswers.Text = "1" Then
+            Label9.Show()
+        End If
+        If IncorrectAnswers.Text = "2" Then
+            Label10.Show()
+        End If
+        If IncorrectAnswers.Text = "3" Then
+            Label11.Show()
+        End If
+        If IncorrectAnswers.Text = "4" Then
+            Label12.Show()
+        End If
+        ' The fifth cross ends the level: the timer stops and the practice screen replaces this
+        ' one.
+        If IncorrectAnswers.Text = "5" Then
+            Label13.Show()
+            Timer1.Stop()
+            PracticeMakesPerfect.Show()
+            Me.Hide()
+        End If
+
+        If IAmScore.Text = "20" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+            StartButton.Enabled = False
+
+            MsgBox("Level complete please go to next level")
+            Addition18.Show()
+            Me.Hide()
+
+        End If
+        CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
+
+        ' The answer above was checked against the previous pair, so the new pair must be drawn
+        ' after the check. Next excludes its upper bound, so each number is 0 to 16.
+        Label1.Text = MyRand.Next(0, 17).ToString
+
+        Label3.Text = MyRand.Next(0, 17).ToString
+
+
+        ' Whole-number sum, e.g. 9 + 8 stores "17", matching what the child types.
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
+
+        UserAnswerTextBox.Text = ""
+
+    End Sub
+
+
+    Private Sub StartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton.Click
+        Multiplication.Close()
+
+        TimerTextBox1.Enabled = False
+
+        Timer1.Start()
+        ButtonNext.Enabled = True
+        StartButton.Enabled = False
+
+        Label1.Text = MyRand.Next(0, 17).ToString
+        Label3.Text = MyRand.Next(0, 17).ToString
+
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
+    End Sub
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+
+        IAmScore.Text = "0"
+        IncorrectAnswers.Text = "0"
+        ' Reset restores the 90-second limit; Start must be pressed again for a new question.
+        TimerTextBox1.Text = "90"
+
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+
+        StartButton.Enabled = True
+        ButtonNext.Enabled = False
+
+        Timer1.Stop()
+    End Sub
+End Class

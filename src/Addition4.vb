@@ -1,0 +1,172 @@
+Public Class Addition4
+    Dim MyRand As New Random
+    Dim Random As Integer
+
+    Private Sub Addition4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If Login.txtUserName.Text <> "" Then
+            UserNameLoggedInLabel.Text = Login.txtUserName.Text
+        End If
+        Me.WindowState = FormWindowState.Maximized
+
+        StartButton.Enabled = True
+        ButtonNext.Enabled = False
+
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+
+
+        Addition3.Hide()
+        Addition5.Hide()
+        Addition6.Hide()
+        Addition7.Hide()
+        Addition8.Hide()
+        Addition9.Hide()
+        Addition10.Hide()
+        Addition11.Hide()
+        Addition12.Hide()
+        Addition13.Hide()
+        Addition14.Hide()
+        Addition15.Hide()
+        Addition16.Hide()
+        Addition17.Hide()
+        Addition18.Hide()
+        Addition19.Hide()
+        Addition20.Hide()
+        Addition21.Hide()
+        Addition22.Hide()
+        Addition23.Hide()
+        Addition24.Hide()
+        Addition25.Hide()
+        Addition26.Hide()
+        Addition27.Hide()
+        Addition28.Hide()
+        Addition29.Hide()
+        Addition30.Hide()
+        Addition31.Hide()
+        Addition32.Hide()
+        Addition33.Hide()
+        Addition40.Hide()
+        Addition50.Hide()
+        Addition60.Hide()
+        Addition70.Hide()
+        Addition80.Hide()
+        Addition90.Hide()
+        Addition100.Hide()
+        Addition110.Hide()
+        Addition120.Hide()
+        Addition1000.Hide()
+        Addition2000.Hide()
+        Addition3000.Hide()
+        Addition4000.Hide()
+
+    End Sub
+
+
+    Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
+        StartButton.Enabled = False
+        ' The answers are compared as text, so " 5" or "05" counts as a mistake, and so does an
+        ' empty box.
+        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+            ' Adding 1 to the label text converts it to a number and back, e.g. "7" becomes "8".
+            IAmScore.Text = IAmScore.Text + 1
+        Else
+            'incorrect
+            'show incorrect score and play audio
+            IncorrectAnswers.Text = IncorrectAnswers.Text + 1
+            ' WaitToComplete blocks the form until the cue ends, so the clock display stalls
+            ' meanwhile.
+            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+        End If
+
+        ' Each cross stays shown once revealed, so by the fifth mistake all five are visible.
+        If IncorrectAnswers.Text = "1" Then
+            Label9.Show()
+        End If
+
+        If IncorrectAnswers.Text = "2" Then
+            Label10.Show()
+
+        End If
+        If IncorrectAnswers.Text = "3" Then
+            Label11.Show()
+
+        End If
+        If IncorrectAnswers.Text = "4" Then
+            Label12.Show()
+
+        End If
+        ' Hiding the form does not end this handler; the score check and the next question below
+        ' still run.
+        If IncorrectAnswers.Text = "5" Then
+            Label13.Show()
+            Timer1.Stop()
+            PracticeMakesPerfect.Show()
+            Me.Hide()
+
+
+        End If
+        'hide form addition 4 and show form addition 5
+
+        If IAmScore.Text = "20" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+            StartButton.Enabled = False
+            MsgBox("Level complete please go to next level")
+            Addition5.Show()
+            Me.Hide()
+
+        End If
+
+        CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
+
+        ' Random.Next excludes its upper bound, so each operand is 0 to 3 and the sum is 0 to 6.
+        Label1.Text = MyRand.Next(0, 4).ToString
+        Label3.Text = MyRand.Next(0, 4).ToString
+
+        ' The sum is stored as text, e.g. 2 + 3 gives "5", to match what the child types.
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
+        UserAnswerTextBox.Text = ""
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' With a 1000 ms interval, 90 reaches "0" after 90 ticks, and reaching it stops the clock.
+        TimerTextBox1.Text = TimerTextBox1.Text - 1
+        If TimerTextBox1.Text = "0" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+            MsgBox("Sorry you run out of time")
+
+        End If
+    End Sub
+
+    Private Sub StartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton.Click
+        Multiplication.Close()
+        TimerTextBox1.Enabled = False
+        Timer1.Start()
+        ButtonNext.Enabled = True
+        StartButton.Enabled = False
+        Label1.Text = MyRand.Next(0, 4).ToString
+        Label3.Text = MyRand.Next(0, 4).ToString
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        StartButton.Enabled = True
+        ButtonNext.Enabled = False
+        ' Reset draws no new question; the next Start does.
+        IAmScore.Text = "0"
+        IncorrectAnswers.Text = "0"
+        TimerTextBox1.Text = "90"
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+        StartButton.Enabled = True
+        Timer1.Stop()
+
+    End Sub
+End Class
