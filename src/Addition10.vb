@@ -84,7 +84,7 @@ Public Class Addition10
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
 
             'Play the randomize audio if wrong answers are made
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         ' Each cross appears only when the count equals its number, so the crosses build up one

@@ -82,7 +82,7 @@ Public Class Addition100
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks the form until the sound ends, and countdown ticks wait with
             ' it.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
 
         End If
 

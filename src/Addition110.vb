@@ -76,7 +76,7 @@ Public Class Addition110
 
             ' WaitToComplete blocks the form until the sound ends, so timer ticks and clicks wait
             ' too.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         If IncorrectAnswers.Text = "1" Then

@@ -87,7 +87,7 @@ Public Class Addition12
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete holds this handler until the sound ends.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         ' Each mark stays shown until Reset hides it.

@@ -74,7 +74,7 @@ Public Class Addition120
             IncorrectAnswers.Text += 1
             ' WaitToComplete blocks the form until the sound has finished, so the countdown
             ' display does not update meanwhile.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
 
         End If
         ' These checks run after the count is raised, so each mistake shows one more cross, and

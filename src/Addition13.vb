@@ -85,7 +85,7 @@ Public Class Addition13
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks the form until the sound ends, so Next cannot be pressed again
             ' meanwhile.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
         ' Each mistake count shows one more X, and the fifth mistake ends the round.
         If IncorrectAnswers.Text = "1" Then

@@ -89,7 +89,7 @@ Public Class Addition14
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks the form until the sound ends, so further clicks wait for it.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
 
         End If
         ' Each wrong answer reveals one more cross, and earlier crosses stay shown, so the count

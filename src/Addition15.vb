@@ -79,7 +79,7 @@ Public Class Addition15
             IncorrectAnswers.Text = CStr(CDbl(IncorrectAnswers.Text) + 1)
             ' WaitToComplete blocks the UI thread until the sound ends, so timer ticks are delayed
             ' meanwhile.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
         ' Each cross appears only on the click that reaches its count, and it stays shown until a
         ' reset.

@@ -93,7 +93,7 @@ Public Class Addition16
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1  'This when the user has got the answer incorrect the IncorrectAnswers text box will be incremented by 1
             ' WaitToComplete holds up the form until the sound ends, and timer ticks wait with it.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
 
         End If
 

@@ -94,7 +94,7 @@ Public Class Addition17
             IncorrectAnswers.Text = IncorrectAnswers.Text() + 1
             ' WaitToComplete blocks the form until the beep finishes.
             My.Computer.Audio.Play _
-                (My.Resources.Resources1.Randomize24, _
+                (My.Resources.Resources.Randomize24, _
                  AudioPlayMode.WaitToComplete)
         End If
 

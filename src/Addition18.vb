@@ -80,7 +80,7 @@ Public Class Addition18
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete holds the form until the sound ends, so no tick runs meanwhile.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
         ' The count rises by one per click, so each cross shows once, in order.
         If (IncorrectAnswers.Text = "1") Then

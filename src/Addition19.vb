@@ -88,7 +88,7 @@ Public Class Addition19
         Else
             IncorrectAnswers.Text = CDbl(IncorrectAnswers.Text) + 1
             ' WaitToComplete blocks this form until the sound ends.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
 
         End If
         ' The count has already been raised above, so the nth wrong answer shows the nth cross.

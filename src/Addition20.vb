@@ -93,7 +93,7 @@ Public Class Addition20
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks the form until the sound ends, which delays timer ticks
             ' meanwhile.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         If IncorrectAnswers.Text = "1" Then

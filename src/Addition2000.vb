@@ -70,7 +70,7 @@ Public Class Addition2000
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks the form until the sound has finished.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         ' The miss count rises by one per click, so each cross is shown once, in order.

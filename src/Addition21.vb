@@ -88,7 +88,7 @@ Public Class Addition21
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete holds the form until the sound ends, and timer ticks wait with it.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
 

@@ -79,7 +79,7 @@ Public Class Addition23
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete holds up the form until the sound ends, and timer ticks wait with it.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
         If IncorrectAnswers.Text = "1" Then
             Label9.Show()

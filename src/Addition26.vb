@@ -76,7 +76,7 @@ Public Class Addition26
             IncorrectAnswers.Text = CStr(CDbl(IncorrectAnswers.Text) + 1)
             ' WaitToComplete blocks the form until the sound ends, so timer ticks are delayed
             ' meanwhile.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         ' Each mistake count from 1 to 5 reveals one more X marker, in order.

@@ -83,7 +83,7 @@ Public Class Addition28
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks the form until the sound ends, so timer ticks wait too.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete) 'to find this sound click on the resources tab on top of the page, click add resource button, click add existing file, find sound
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete) 'to find this sound click on the resources tab on top of the page, click add resource button, click add existing file, find sound
         End If
 
 

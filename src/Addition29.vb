@@ -83,7 +83,7 @@ Public Class Addition29
 
             ' WaitToComplete blocks the form until the sound ends, so the next question appears
             ' only afterwards.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
 
         End If
 

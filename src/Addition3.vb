@@ -71,7 +71,7 @@ Public Class Addition3
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks the form until the sound ends, so timer ticks are held back
             ' meanwhile.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete) 'adds sound effect when answer incorrect
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete) 'adds sound effect when answer incorrect
         End If
 
         ' Each cross appears when the miss count reaches its exact value, so five misses show all

@@ -90,7 +90,7 @@ Public Class Addition3000
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
 
             ' WaitToComplete blocks the form until the sound ends, so timer ticks wait too.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
 
         End If
 

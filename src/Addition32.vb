@@ -71,7 +71,7 @@ Public Class Addition32
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete keeps the form unresponsive until the sound ends.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
         If IncorrectAnswers.Text = "1" Then
             Label9.Show()

@@ -70,7 +70,7 @@ Public Class Addition33
             IAmScore.Text = (IAmScore.Text) + 1
         Else
             IncorrectAnswers.Text = (IncorrectAnswers.Text) + 1
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
         ' Each mistake shows one more X mark. Only the exact counts 1 to 5 match.
         If IncorrectAnswers.Text = "1" Then

@@ -92,7 +92,7 @@ Public Class Addition34
             IncorrectAnswers.Text = CDbl(IncorrectAnswers.Text) + 1
             ' WaitToComplete holds the form until the sound ends, so typing and timer ticks wait
             ' for it.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         ' Each X is shown only when the count equals its exact value, so the five marks appear one

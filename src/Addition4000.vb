@@ -72,7 +72,7 @@ Public Class Addition4000
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks the form until the sound ends, so the child cannot answer
             ' during it.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
         'This is my code which locks the form and makes the user have to do the practice makes perfect form after 5 wrong answers have been submitted.
         If IncorrectAnswers.Text = "1" Then

@@ -80,7 +80,7 @@ Public Class Addition50
 
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         ' These checks run after the count changes, so each mistake reveals exactly one more X.

@@ -78,7 +78,7 @@ Public Class Addition6
 
             IncorrectAnswers.Text += 1
             ' WaitToComplete blocks the form until the sound ends.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
 
         End If
 

@@ -69,7 +69,7 @@ Public Class Addition60
             IncorrectAnswers.Text = CDbl(IncorrectAnswers.Text) + 1
 
             ' WaitToComplete blocks the form until the sound ends, so timer ticks are delayed too.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
         ' Each mark depends on the exact count text. The form hides at five, so no sixth mark is
         ' shown.

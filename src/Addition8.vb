@@ -79,7 +79,7 @@ Public Class Addition8
 
             ' WaitToComplete blocks the form until the sound ends, so the next question appears
             ' only after it.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24,
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24,
             AudioPlayMode.WaitToComplete)
 
         End If

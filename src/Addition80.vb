@@ -84,7 +84,7 @@ Public Class Addition80
             ' "07" counts as a miss.
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             '******* added a sound when user selects an incorrect answer
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         '************** used when incorrect score added

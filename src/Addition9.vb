@@ -79,7 +79,7 @@ Public Class Addition9
         Else
             IncorrectAnswers.Text += 1
             ' WaitToComplete blocks the form until the sound ends, so further clicks wait.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         ' Each miss count from 1 to 5 reveals one more X label.

@@ -76,7 +76,7 @@ Public Class Addition90
 
             'This is the sad sound for when people
             'give a wrong answer.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
         ' One cross is shown per mistake, and the fifth mistake leaves this level for the practice
         ' screen.

@@ -12,7 +12,7 @@ Public Class Level1
         Else
             IncorrectAnswers.Text += 1
             ' WaitToComplete blocks the form until the sound finishes.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
 
         End If
         ' Each picture matches an exact mistake count, so a counter that skips a value skips its

@@ -37,7 +37,7 @@ Public Class Level2_40
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks the form until the sound ends, so timer ticks and clicks queue
             ' up behind it.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         ' The checks run after the increment, so the Nth wrong answer reveals the Nth picture.

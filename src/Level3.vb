@@ -28,7 +28,7 @@ Public Class Level3
             IncorrectAnswers.Text += 1
             ' WaitToComplete blocks until the sound ends, so the picture and the next question
             ' appear only afterwards.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
         ' The counts are checked as text after the numeric increment; earlier pictures stay shown
         ' until Reset hides them.

@@ -27,7 +27,7 @@ Public Class Level4_40
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete holds the form until the sound ends, so the count and picture update
             ' only after it finishes.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
         ' Lower pictures stay shown, so the row fills up one picture per mistake. The tests need
         ' exact text, so nothing new happens after five.

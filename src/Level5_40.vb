@@ -34,7 +34,7 @@ Public Class Level5_40
         Else
             IncorrectAnswers.Text += 1
             ' WaitToComplete keeps this handler from returning until the sound has finished.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)     'plays WRONG wav file
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)     'plays WRONG wav file
         End If
 
         ' These checks match the exact text, so each picture appears only on the click that brings

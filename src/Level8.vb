@@ -31,7 +31,7 @@ Public Class Level8
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
 
             ' WaitToComplete holds the form until the sound ends, so clicks and ticks wait.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
         If IncorrectAnswers.Text = "1" Then
             PictureBox1.Show()

@@ -26,7 +26,7 @@ Public Class Master1
             IncorrectAnswers.Text += 1
             ' WaitToComplete holds the form until the sound finishes, so the next sum appears only
             ' after it.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         ' Checked after the increment, so each mistake adds one more picture and earlier ones stay

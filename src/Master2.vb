@@ -28,7 +28,7 @@ Public Class Master2
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks this handler until the sound ends. Timer ticks wait until
             ' then.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
 
         End If
 

@@ -3,9 +3,9 @@ Public Class MathsForAll
     Dim Random As Integer
     Private Sub MathsForAll_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         WindowState = FormWindowState.Maximized
-        ' Starting and Login are referenced as default form instances, so this reads the same
+        ' Start and Login are referenced as default form instances, so this reads the same
         ' Login form the pupil typed into.
-        Starting.Hide()
+        Start.Hide()
         ' An empty login name leaves the designer text "The one with no name" in place.
         If Not (Login.txtUserName.Text = "") Then
             UserNameLoggedInLabel.Text = Login.txtUserName.Text

@@ -49,7 +49,7 @@ Public Class Start
 
     Private Sub Start_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' WaitToComplete blocks Load until the tune ends, so the countdown starts only afterwards.
-        My.Computer.Audio.Play(My.Resources.Resources1.tunes, AudioPlayMode.WaitToComplete)
+        My.Computer.Audio.Play(My.Resources.Resources.tunes, AudioPlayMode.WaitToComplete)
         Me.WindowState = FormWindowState.Maximized
         Timer1.Start()
 

@@ -70,7 +70,7 @@ Public Class TimesTable4
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks until the sound ends, so the next question appears only after
             ' it.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         ' Each mistake shows one more picture and earlier ones stay shown; the fifth ends the

@@ -73,7 +73,7 @@ Public Class TimesTables10
             Me.IncorrectAnswers.Text += 1
 
             ' WaitToComplete blocks the form until the sound ends, so timer ticks wait too.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
         If Me.IncorrectAnswers.Text = "1" Then
             Me.PictureBox1.Show()

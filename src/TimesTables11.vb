@@ -17,7 +17,7 @@ Public Class TimesTables11
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks the form until the sound finishes, so the next question
             ' appears only after it.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         ' These checks run after the count is updated, so each wrong answer from 1 to 5 reveals

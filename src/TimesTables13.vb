@@ -66,7 +66,7 @@ Public Class TimesTables13
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks the UI thread until the sound ends, which also holds back
             ' timer ticks.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         ' Each picture appears when the wrong count reaches its number and stays shown until

@@ -63,7 +63,7 @@ Public Class TimesTables14
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete holds the UI thread until the sound ends, so timer ticks and clicks
             ' wait until it finishes.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
 
         End If
 

@@ -14,7 +14,7 @@ Public Class TimesTables15
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks the form until the sound ends, so the next question appears
             ' only afterwards.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, _
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, _
                                    AudioPlayMode.WaitToComplete)
         End If
 

@@ -72,7 +72,7 @@ Public Class TimesTables3
             'if answer is incorrect add to incorrect count
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' The form does not respond until the sound has finished playing.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, _
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, _
                 AudioPlayMode.WaitToComplete)
         End If
         'add incorrects to table

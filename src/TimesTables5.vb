@@ -39,7 +39,7 @@ Public Class TimesTables5
         Else
             IncorrectAnswers.Text += 1
             ' WaitToComplete blocks the form until the sound ends.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
 
         End If
         ' These run after the counter update, so each mistake shows the picture for the new count;

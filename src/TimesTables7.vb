@@ -24,7 +24,7 @@ Public Class TimesTables7
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' WaitToComplete blocks the form until the sound has finished.
-            My.Computer.Audio.Play(CType(My.Resources.Resources1.Randomize24, Stream), AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(CType(My.Resources.Resources.Randomize24, Stream), AudioPlayMode.WaitToComplete)
 
         End If
 

@@ -67,7 +67,7 @@ Public Class TimesTables8
             IncorrectAnswers.Text = CDbl(IncorrectAnswers.Text) + 1
             ' WaitToComplete blocks the form until the sound ends, so countdown ticks are held
             ' back meanwhile.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         If IncorrectAnswers.Text = "1" Then

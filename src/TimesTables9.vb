@@ -68,7 +68,7 @@ Public Class TimesTables9
         Else
             IncorrectAnswers.Text = CType(IncorrectAnswers.Text + 1, Double)
             ' WaitToComplete blocks the form until the sound ends; no ticks are handled meanwhile.
-            My.Computer.Audio.Play(CType(My.Resources.Resources1.Randomize24, Stream), AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(CType(My.Resources.Resources.Randomize24, Stream), AudioPlayMode.WaitToComplete)
         End If
       
         If IncorrectAnswers.Text = "1" Then

@@ -83,7 +83,7 @@ Public Class Addition22
             IncorrectAnswers.Text = CStr(CDbl(IncorrectAnswers.Text) + 1)
             ' WaitToComplete blocks the form until the sound ends, so timer ticks and input wait
             ' until then.
-            My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.Resources.Randomize24, AudioPlayMode.WaitToComplete)
         End If
 
         ' Each mistake count shows one more X, and the fifth mistake leaves for the practice

@@ -1,0 +1,3 @@
+Public Class AddingGame
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Additionvb
+
+End Class

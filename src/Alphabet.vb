@@ -1,0 +1,3 @@
+Public Class Alphabet
+
+End Class

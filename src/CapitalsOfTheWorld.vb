@@ -1,0 +1,3 @@
+Public Class CapitalsOfTheWorld
+
+End Class

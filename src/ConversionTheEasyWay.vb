@@ -1,0 +1,3 @@
+Public Class ConversionTheEasyWay
+
+End Class

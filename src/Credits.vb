@@ -1,0 +1,3 @@
+Public Class Credits
+
+End Class

@@ -1,0 +1,3 @@
+Public Class DivisionLevel1
+
+End Class

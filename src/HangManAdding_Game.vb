@@ -1,0 +1,3 @@
+Public Class HangManAdding_Game
+
+End Class

@@ -1,0 +1,3 @@
+Public Class HigherThan
+
+End Class

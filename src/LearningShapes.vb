@@ -1,0 +1,3 @@
+Public Class LearningShapes
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Level6
+
+End Class

@@ -1,0 +1,3 @@
+Public Class MultipleChoiceAddition40
+
+End Class

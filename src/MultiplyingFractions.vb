@@ -1,0 +1,3 @@
+Public Class MultiplyingFractions
+
+End Class

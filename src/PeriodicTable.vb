@@ -1,0 +1,3 @@
+Public Class PeriodicTable
+
+End Class

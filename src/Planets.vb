@@ -1,0 +1,3 @@
+Public Class Planets
+
+End Class

@@ -1,0 +1,3 @@
+Public Class PracticeMakesPerfect
+
+End Class

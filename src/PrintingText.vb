@@ -1,0 +1,3 @@
+Public Class PrintingText
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Subtraction
+
+End Class

@@ -1,0 +1,3 @@
+Public Class test
+
+End Class
