@@ -59,10 +59,9 @@ Partial Public Class AdditionTable
     Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
 
     ''' <summary>
-    ''' This has no Handles clause, so it runs only if it is attached to the form's Load event with
-    ''' AddHandler.
+    ''' The Handles clause runs this on the form's Load event.
     ''' </summary>
-    Private Sub AdditionTable_Load(sender As Object, e As EventArgs)
+    Private Sub AdditionTable_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Setting this in Load takes effect before the form is first shown, so it opens full
         ' screen.
         Me.WindowState = FormWindowState.Maximized
