@@ -129,7 +129,7 @@ Public Class Addition10
         ' Next(0, 10) excludes its upper bound, so each number is from 0 to 9.
         Label1.Text = MyRand.Next(0, 10).ToString
         Label3.Text = MyRand.Next(0, 10).ToString
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
         UserAnswerTextBox.Text = ""
     End Sub
 
@@ -155,7 +155,7 @@ Public Class Addition10
         StartButton.Enabled = False
         Label1.Text = MyRand.Next(0, 10).ToString
         Label3.Text = MyRand.Next(0, 10).ToString
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
     End Sub
 
     Private Sub Label10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label10.Click
@@ -179,7 +179,7 @@ Public Class Addition10
         Addition8.Hide()
         Addition9.Hide()
         Me.Hide()
-
+        Addition11.Hide()
 
 
         Addition12.Hide()
@@ -204,6 +204,7 @@ Public Class Addition10
         Addition31.Hide()
         Addition32.Hide()
         Addition33.Hide()
+        Addition34.Hide()
         Addition40.Hide()
         Addition50.Hide()
         Addition60.Hide()

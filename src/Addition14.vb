@@ -136,7 +136,7 @@ Public Class Addition14
         ' Next(0, 14) returns 0 to 13.
         Label1.Text = MyRand.Next(0, 14).ToString
         Label3.Text = MyRand.Next(0, 14).ToString
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
         UserAnswerTextBox.Text = ""
     End Sub
 
@@ -148,7 +148,7 @@ Public Class Addition14
         StartButton.Enabled = False
         Label1.Text = MyRand.Next(0, 14).ToString
         Label3.Text = MyRand.Next(0, 14).ToString
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
 
     End Sub
 

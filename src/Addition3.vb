@@ -108,7 +108,7 @@ Public Class Addition3
         CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
         Label1.Text = MyRand.Next(0, 3).ToString
         Label3.Text = MyRand.Next(0, 3).ToString
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
         UserAnswerTextBox.Text = ""
     End Sub
 

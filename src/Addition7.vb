@@ -129,7 +129,7 @@ Public Class Addition7
         ' Next(0, 7) excludes the upper bound, so each number drawn is from 0 to 6.
         Label1.Text = MyRand.Next(0, 7).ToString
         Label3.Text = MyRand.Next(0, 7).ToString
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
 
         UserAnswerTextBox.Text = ""
     End Sub
@@ -163,7 +163,7 @@ Public Class Addition7
 
         Label1.Text = MyRand.Next(0, 7).ToString
         Label3.Text = MyRand.Next(0, 7).ToString
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text   'Add two numbers together and then compare it with the user's answer
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)   'Add two numbers together and then compare it with the user's answer
 
     End Sub
 
