@@ -12,7 +12,7 @@ Partial Public Class RomanNumerals
     ''' value as decimal digits. When either string is edited, the numeral and the digit string must
     ''' still stand for the same number.
     ''' </summary>
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         ' XXVI reads as X + X + V + I = 10 + 10 + 5 + 1 = 26.
         TextBox1.Text = "XXVI"
 
@@ -34,7 +34,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         TextBox1.Text = "XXVII"
 
         Dim text As String
@@ -46,7 +46,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
         TextBox1.Text = "XXVIII"
 
         Dim text As String
@@ -58,7 +58,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         ' XXIX uses subtraction in the units place: 20 + (10 - 1) = 29.
         TextBox1.Text = "XXIX"
 
@@ -71,7 +71,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
         TextBox1.Text = "XXX"
 
         Dim text As String
@@ -84,7 +84,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         TextBox1.Text = "XXXI"
 
         Dim text As String
@@ -96,7 +96,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
         TextBox1.Text = "XXXII"
 
         Dim text As String
@@ -108,7 +108,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         TextBox1.Text = "XXXIII"
 
         Dim text As String
@@ -120,7 +120,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
         TextBox1.Text = "XXXIV"
 
         Dim text As String
@@ -132,7 +132,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
         TextBox1.Text = "XXXV"
 
         Dim text As String
@@ -144,7 +144,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
         TextBox1.Text = "XXXVI"
 
         Dim text As String
@@ -156,7 +156,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
         TextBox1.Text = "XXXVII"
 
         Dim text As String
@@ -169,7 +169,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         TextBox1.Text = "XXXVIII"
 
         Dim text As String
@@ -181,7 +181,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
         TextBox1.Text = "XXXIX"
 
         Dim text As String
@@ -193,7 +193,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button40.Click
         ' XL is the first subtractive tens value: 50 - 10 = 40. The units are then appended, as in
         ' XLI = 41.
         TextBox1.Text = "XL"
@@ -208,7 +208,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
         TextBox1.Text = "XLI"
 
         Dim text As String
@@ -219,7 +219,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
         TextBox1.Text = "XLII"
 
         Dim text As String
@@ -232,7 +232,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
         TextBox1.Text = "XLIII"
 
         Dim text As String
@@ -245,7 +245,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
         TextBox1.Text = "XLIV"
 
         Dim text As String
@@ -257,7 +257,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click
         TextBox1.Text = "XLV"
 
         Dim text As String
@@ -270,7 +270,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
         TextBox1.Text = "XLVI"
 
         Dim text As String
@@ -283,7 +283,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
         TextBox1.Text = "XLVII"
 
         Dim text As String
@@ -296,7 +296,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button48.Click
         TextBox1.Text = "XLVIII"
 
         Dim text As String
@@ -309,7 +309,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
         TextBox1.Text = "XLIX"
 
         Dim text As String
@@ -321,7 +321,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
         ' L = 50 on its own. From here on the tens part is additive again, as in LX = 50 + 10 =
         ' 60.
         TextBox1.Text = "L"
@@ -336,7 +336,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
         TextBox1.Text = "LI"
 
         Dim text As String
@@ -348,7 +348,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button52.Click
         TextBox1.Text = "LII"
         Dim text As String
 
@@ -359,7 +359,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button53.Click
         TextBox1.Text = "LIII"
         Dim text As String
         text = "53"
@@ -369,7 +369,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button54.Click
         TextBox1.Text = "LIV"
         Dim text As String
         text = "54"
@@ -379,7 +379,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button55.Click
         TextBox1.Text = "LV"
         Dim text As String
         text = "55"
@@ -389,7 +389,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button56.Click
         TextBox1.Text = "LVI"
         Dim text As String
         text = "56"
@@ -400,7 +400,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button57.Click
         TextBox1.Text = "LVII"
 
         Dim text As String
@@ -411,7 +411,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button58.Click
         TextBox1.Text = "LVIII"
 
         Dim text As String
@@ -423,7 +423,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button59.Click
         TextBox1.Text = "LIX"
 
         Dim text As String
@@ -435,7 +435,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button60.Click
         TextBox1.Text = "LX"
 
         Dim text As String
@@ -446,7 +446,7 @@ Partial Public Class RomanNumerals
         obj.Speak(text)
     End Sub
 
-    Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button61.Click
         TextBox1.Text = "LXI"
 
         Dim text As String

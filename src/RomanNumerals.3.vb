@@ -1,7 +1,7 @@
 Partial Public Class RomanNumerals
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button62.Click
         ' 62 = L (50) + X (10) + II (2). Each handler holds its own literal and nothing converts
         ' the number, so a wrong numeral has to be corrected in that one handler.
         TextBox1.Text = "LXII"
@@ -21,7 +21,7 @@ Partial Public Class RomanNumerals
         Say62.Speak(a62)
     End Sub
 
-    Private Sub Button63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button63.Click
         TextBox1.Text = "LXIII"
         Dim a63 As String
         Dim Say63 As Object
@@ -30,7 +30,7 @@ Partial Public Class RomanNumerals
         Say63.Speak(a63)
     End Sub
 
-    Private Sub Button64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button64.Click
         ' Subtractive form: IV is 5 - 1, so LXIV = 50 + 10 + 4 = 64, not LXIIII.
         TextBox1.Text = "LXIV"
         Dim a64 As String
@@ -40,7 +40,7 @@ Partial Public Class RomanNumerals
         Say64.Speak(a64)
     End Sub
 
-    Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button65.Click
         TextBox1.Text = "LXV"
         Dim a65 As String
         Dim Say65 As Object
@@ -49,7 +49,7 @@ Partial Public Class RomanNumerals
         Say65.Speak(a65)
     End Sub
 
-    Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button66.Click
         TextBox1.Text = "LXVI"
         Dim a66 As String
         Dim Say66 As Object
@@ -58,7 +58,7 @@ Partial Public Class RomanNumerals
         Say66.Speak(a66)
     End Sub
 
-    Private Sub Button67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button67.Click
         TextBox1.Text = "LXVII"
         Dim a67 As String
         Dim Say67 As Object
@@ -67,7 +67,7 @@ Partial Public Class RomanNumerals
         Say67.Speak(a67)
     End Sub
 
-    Private Sub Button68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button68.Click
         TextBox1.Text = "LXVIII"
         Dim a68 As String
         Dim Say68 As Object
@@ -76,7 +76,7 @@ Partial Public Class RomanNumerals
         Say68.Speak(a68)
     End Sub
 
-    Private Sub Button69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button69.Click
         ' IX is 10 - 1, so LXIX = 50 + 10 + 9 = 69.
         TextBox1.Text = "LXIX"
         Dim a69 As String
@@ -86,7 +86,7 @@ Partial Public Class RomanNumerals
         Say69.Speak(a69)
     End Sub
 
-    Private Sub Button70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button70.Click
         TextBox1.Text = "LXX"
         Dim a70 As String
         Dim Say70 As Object
@@ -95,7 +95,7 @@ Partial Public Class RomanNumerals
         Say70.Speak(a70)
     End Sub
 
-    Private Sub Button72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button72.Click
         TextBox1.Text = "LXXII"
         Dim a72 As String
         Dim Say72 As Object
@@ -104,7 +104,7 @@ Partial Public Class RomanNumerals
         Say72.Speak(a72)
     End Sub
 
-    Private Sub Button73_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button73_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button73.Click
         TextBox1.Text = "LXXIII"
         Dim a73 As String
         Dim Say73 As Object
@@ -113,7 +113,7 @@ Partial Public Class RomanNumerals
         Say73.Speak(a73)
     End Sub
 
-    Private Sub Button74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button74.Click
         TextBox1.Text = "LXXIV"
         Dim a74 As String
         Dim Say74 As Object
@@ -122,7 +122,7 @@ Partial Public Class RomanNumerals
         Say74.Speak(a74)
     End Sub
 
-    Private Sub Button75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button75.Click
         TextBox1.Text = "LXXV"
         Dim a75 As String
         Dim Say75 As Object
@@ -131,7 +131,7 @@ Partial Public Class RomanNumerals
         Say75.Speak(a75)
     End Sub
 
-    Private Sub Button76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button76.Click
         TextBox1.Text = "LXXVI"
         Dim a76 As String
         Dim Say76 As Object
@@ -140,7 +140,7 @@ Partial Public Class RomanNumerals
         Say76.Speak(a76)
     End Sub
 
-    Private Sub Button77_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button77_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button77.Click
         TextBox1.Text = "LXXVII"
         Dim a77 As String
         Dim Say77 As Object
@@ -150,7 +150,7 @@ Partial Public Class RomanNumerals
 
     End Sub
 
-    Private Sub Button78_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button78_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button78.Click
         TextBox1.Text = "LXXVIII"
         Dim a78 As String
         Dim Say78 As Object
@@ -159,7 +159,7 @@ Partial Public Class RomanNumerals
         Say78.Speak(a78)
     End Sub
 
-    Private Sub Button79_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button79_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button79.Click
         TextBox1.Text = "LXXIX"
         Dim a79 As String
         Dim Say79 As Object
@@ -192,7 +192,7 @@ Partial Public Class RomanNumerals
         Say1000.Speak(a1000)
     End Sub
 
-    Private Sub Button71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button71.Click
         ' LXXI = 50 + 20 + 1. Where this handler sits in the file has no effect on which button it
         ' serves.
         TextBox1.Text = "LXXI"
@@ -204,7 +204,7 @@ Partial Public Class RomanNumerals
     End Sub
 
 
-    Private Sub Button80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button80.Click
         TextBox1.Text = "LXXX"
         Dim a80 As String
         Dim Say80 As Object
@@ -213,7 +213,7 @@ Partial Public Class RomanNumerals
         Say80.Speak(a80)
     End Sub
 
-    Private Sub Button81_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button81_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button81.Click
         TextBox1.Text = "LXXXI"
         Dim a81 As String
         Dim Say81 As Object
@@ -222,7 +222,7 @@ Partial Public Class RomanNumerals
         Say81.Speak(a81)
     End Sub
 
-    Private Sub Button82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button82.Click
         TextBox1.Text = "LXXXII"
         Dim a82 As String
         Dim Say82 As Object
@@ -231,7 +231,7 @@ Partial Public Class RomanNumerals
         Say82.Speak(a82)
     End Sub
 
-    Private Sub Button83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button83.Click
         TextBox1.Text = "LXXXIII"
         Dim a83 As String
         Dim Say83 As Object
@@ -240,7 +240,7 @@ Partial Public Class RomanNumerals
         Say83.Speak(a83)
     End Sub
 
-    Private Sub Button84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button84.Click
         TextBox1.Text = "LXXXIV"
         Dim a84 As String
         Dim Say84 As Object
@@ -249,7 +249,7 @@ Partial Public Class RomanNumerals
         Say84.Speak(a84)
     End Sub
 
-    Private Sub Button85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button85.Click
         TextBox1.Text = "LXXXV"
         Dim a85 As String
         Dim Say85 As Object
@@ -258,7 +258,7 @@ Partial Public Class RomanNumerals
         Say85.Speak(a85)
     End Sub
 
-    Private Sub Button86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button86.Click
         TextBox1.Text = "LXXXVI"
         Dim a86 As String
         Dim Say86 As Object
@@ -267,7 +267,7 @@ Partial Public Class RomanNumerals
         Say86.Speak(a86)
     End Sub
 
-    Private Sub Button87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button87.Click
         TextBox1.Text = "LXXXVII"
         Dim a87 As String
         Dim Say87 As Object
@@ -276,7 +276,7 @@ Partial Public Class RomanNumerals
         Say87.Speak(a87)
     End Sub
 
-    Private Sub Button88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button88.Click
         TextBox1.Text = "LXXXVIII"
         ' LXXXVIII = 50 + 30 + 5 + 3 is the longest numeral here at eight characters, so the text
         ' box has to fit it.
@@ -287,7 +287,7 @@ Partial Public Class RomanNumerals
         Say88.Speak(a88)
     End Sub
 
-    Private Sub Button89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button89.Click
         TextBox1.Text = "LXXXIX"
         Dim a89 As String
         Dim Say89 As Object
@@ -296,7 +296,7 @@ Partial Public Class RomanNumerals
         Say89.Speak(a89)
     End Sub
 
-    Private Sub Button90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button90.Click
         ' XC is 100 - 10, so 90 is written XC rather than LXXXX. Letters after it add on, for
         ' example XCIII = 90 + 3.
         TextBox1.Text = "XC"
@@ -307,7 +307,7 @@ Partial Public Class RomanNumerals
         Say90.Speak(a90)
     End Sub
 
-    Private Sub Button91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button91.Click
         TextBox1.Text = "XCI"
         Dim a91 As String
         Dim Say91 As Object
@@ -316,7 +316,7 @@ Partial Public Class RomanNumerals
         Say91.Speak(a91)
     End Sub
 
-    Private Sub Button92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button92.Click
         TextBox1.Text = "XCII"
         Dim a92 As String
         Dim Say92 As Object
@@ -325,7 +325,7 @@ Partial Public Class RomanNumerals
         Say92.Speak(a92)
     End Sub
 
-    Private Sub Button93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button93.Click
         TextBox1.Text = "XCIII"
         Dim a93 As String
         Dim Say93 As Object
@@ -334,7 +334,7 @@ Partial Public Class RomanNumerals
         Say93.Speak(a93)
     End Sub
 
-    Private Sub Button94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button94.Click
         ' Two subtractive pairs in a row: XCIV = (100 - 10) + (5 - 1) = 94.
         TextBox1.Text = "XCIV"
         Dim a94 As String
@@ -344,7 +344,7 @@ Partial Public Class RomanNumerals
         Say94.Speak(a94)
     End Sub
 
-    Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button95.Click
         TextBox1.Text = "XCV"
         Dim a95 As String
         Dim Say95 As Object

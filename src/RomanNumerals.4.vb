@@ -5,7 +5,7 @@ Partial Public Class RomanNumerals
     ''' Each handler pairs a numeral with the number spoken, so change both together or the box and
     ''' the voice disagree. XCVI is XC (100 minus 10 = 90) plus VI (6) = 96.
     ''' </summary>
-    Private Sub Button96_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button96_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button96.Click
         TextBox1.Text = "XCVI"
         ' The voice is a late-bound COM object typed As Object. The Speak call below compiles only
         ' with Option Strict Off and is resolved at run time. A new voice is created on every
@@ -18,7 +18,7 @@ Partial Public Class RomanNumerals
         speaker.Speak(text)
     End Sub
 
-    Private Sub Button97_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button97_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button97.Click
         TextBox1.Text = "XCVII"
         Dim speaker As Object = CreateObject("Sapi.Spvoice")
         Dim text As String 
@@ -26,7 +26,7 @@ Partial Public Class RomanNumerals
         speaker.Speak(text)
     End Sub
 
-    Private Sub Button98_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button98_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button98.Click
         TextBox1.Text = "XCVIII"
         Dim speaker As Object = CreateObject("Sapi.Spvoice")
         Dim text As String 
@@ -34,7 +34,7 @@ Partial Public Class RomanNumerals
         speaker.Speak(text)
     End Sub
 
-    Private Sub Button99_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button99_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button99.Click
         TextBox1.Text = "XCIX"
         Dim speaker As Object = CreateObject("Sapi.Spvoice")
         Dim text As String 
@@ -42,7 +42,7 @@ Partial Public Class RomanNumerals
         speaker.Speak(text)
     End Sub
 
-    Private Sub Button100_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button100_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button100.Click
         TextBox1.Text = "C"
         Dim speaker As Object = CreateObject("Sapi.Spvoice")
         Dim text As String 
@@ -124,7 +124,7 @@ Partial Public Class RomanNumerals
         speaker.Speak(text)
     End Sub
 
-    Private Sub Button106_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button106_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button106.Click
         TextBox1.Text = "CVI"
         Dim speaker As Object = CreateObject("Sapi.Spvoice")
         Dim text As String 
@@ -132,7 +132,7 @@ Partial Public Class RomanNumerals
         speaker.Speak(text)
     End Sub
 
-    Private Sub Button105_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button105_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button105.Click
         TextBox1.Text = "CV"
         Dim speaker As Object = CreateObject("Sapi.Spvoice")
         Dim text As String 
@@ -140,7 +140,7 @@ Partial Public Class RomanNumerals
         speaker.Speak(text)
     End Sub
 
-    Private Sub Button104_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button104_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button104.Click
         ' CIV is 100 plus IV (5 minus 1 = 4).
         TextBox1.Text = "CIV"
         Dim speaker As Object = CreateObject("Sapi.Spvoice")
@@ -149,7 +149,7 @@ Partial Public Class RomanNumerals
         speaker.Speak(text)
     End Sub
 
-    Private Sub Button103_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button103_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button103.Click
         TextBox1.Text = "CIII"
         Dim speaker As Object = CreateObject("Sapi.Spvoice")
         Dim text As String 
@@ -157,7 +157,7 @@ Partial Public Class RomanNumerals
         speaker.Speak(text)
     End Sub
 
-    Private Sub Button102_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button102_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button102.Click
         TextBox1.Text = "CII"
         Dim speaker As Object = CreateObject("Sapi.Spvoice")
         Dim text As String 
@@ -165,7 +165,7 @@ Partial Public Class RomanNumerals
         speaker.Speak(text)
     End Sub
 
-    Private Sub Button101_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button101_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button101.Click
         TextBox1.Text = "CI" 
         Dim speaker As Object = CreateObject("Sapi.Spvoice")
         Dim text As String 

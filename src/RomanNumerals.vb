@@ -37,11 +37,10 @@ Partial Public Class RomanNumerals
         End If
     End Sub
     ''' <summary>
-    ''' None of the number handlers has a Handles clause, so each runs only if it is attached with
-    ''' AddHandler. Handlers exist for Button1 to Button25, and each pairs one numeral with the same
-    ''' number written in digits.
+    ''' Each number handler is attached to its button with a Handles clause. Handlers exist for
+    ''' Button1 to Button25, and each pairs one numeral with the same number written in digits.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         TextBox1.Text = "I"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -59,7 +58,7 @@ Partial Public Class RomanNumerals
         ' number has been spoken.
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         TextBox1.Text = "II"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -70,7 +69,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         TextBox1.Text = "III"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -81,7 +80,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         TextBox1.Text = "IV"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -92,7 +91,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         TextBox1.Text = "V"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -103,7 +102,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         TextBox1.Text = "VI"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -114,7 +113,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         TextBox1.Text = "VII"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -125,7 +124,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         TextBox1.Text = "VIII"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -136,7 +135,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         ' IX is 10 - 1 = 9.
         TextBox1.Text = "IX"
 
@@ -148,7 +147,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         TextBox1.Text = "X"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -159,7 +158,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         TextBox1.Text = "XI"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -170,7 +169,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         TextBox1.Text = "XII"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -181,7 +180,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         TextBox1.Text = "XIII"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -192,7 +191,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         ' XIV is 10 + (5 - 1) = 14.
         TextBox1.Text = "XIV"
 
@@ -204,7 +203,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         TextBox1.Text = "XV"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -215,7 +214,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         TextBox1.Text = "XVII"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -226,7 +225,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         TextBox1.Text = "XVIII"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -237,7 +236,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         ' XIX is 10 + (10 - 1) = 19.
         TextBox1.Text = "XIX"
 
@@ -249,7 +248,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         TextBox1.Text = "XX"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -260,7 +259,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         TextBox1.Text = "XXI"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -275,7 +274,7 @@ Partial Public Class RomanNumerals
     ''' This handler sits after Button21 in the file, but handlers are matched by how they are
     ''' attached, not by their order in the file, so this placement changes nothing.
     ''' </summary>
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         TextBox1.Text = "XVI"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -286,7 +285,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         TextBox1.Text = "XXII"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -297,7 +296,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         TextBox1.Text = "XXIII"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
@@ -308,7 +307,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         ' XXIV is 10 + 10 + (5 - 1) = 24.
         TextBox1.Text = "XXIV"
 
@@ -320,7 +319,7 @@ Partial Public Class RomanNumerals
 
         SAPI.Speak(SayText)
     End Sub
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         TextBox1.Text = "XXV"
 
         ' Say after Entering the text in Roman Numerals.. do not convert to Words for debugging..
