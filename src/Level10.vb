@@ -50,7 +50,7 @@ Public Class Level10
         If IncorrectAnswers.Text = "5" Then
             Timer1.Stop()
             PracticeMakesPerfect.Show()
-            End
+            Me.Hide()
         End If
 
         ' Only an exact "20" ends the level; the code then goes on to set a new problem.
