@@ -125,9 +125,9 @@ Public Class Addition11
             Me.Hide()
         End If
         CorrectAnswerTextBox.Text = (Label1.Text * Label3.Text)
-        ' MyRand.Next(0, 13) returns 0 to 12 inclusive.
-        Label1.Text = MyRand.Next(0, 13).ToString
-        Label3.Text = MyRand.Next(0, 13).ToString
+        ' MyRand.Next(0, 11) returns 0 to 10 inclusive.
+        Label1.Text = MyRand.Next(0, 11).ToString
+        Label3.Text = MyRand.Next(0, 11).ToString
         ' CorrectAnswerTextBox holds the expected sum as text, for example 5 and 7 give "12".
         CorrectAnswerTextBox.Text = (CDbl(Label1.Text) + CDbl(Label3.Text))
         UserAnswerTextBox.Text = ""
@@ -141,8 +141,8 @@ Public Class Addition11
         Timer1.Start()
         ButtonNext.Enabled = True
         StartButton.Enabled = False
-        Label1.Text = MyRand.Next(0, 13).ToString
-        Label3.Text = MyRand.Next(0, 13).ToString
+        Label1.Text = MyRand.Next(0, 11).ToString
+        Label3.Text = MyRand.Next(0, 11).ToString
         CorrectAnswerTextBox.Text = (CDbl(Label1.Text) + CDbl(Label3.Text))
 
     End Sub

@@ -117,8 +117,8 @@ Public Class Addition6
             Me.Hide()
         End If
         CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
-        Label1.Text = MyRand.Next(0, 60).ToString
-        Label3.Text = MyRand.Next(0, 60).ToString
+        Label1.Text = MyRand.Next(0, 6).ToString
+        Label3.Text = MyRand.Next(0, 6).ToString
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
         UserAnswerTextBox.Text = ""
 
@@ -142,9 +142,9 @@ Public Class Addition6
         Timer1.Start()
         ButtonNext.Enabled = True
         StartButton.Enabled = False
-        ' Next(0, 60) excludes its upper bound, so each operand is 0 to 59.
-        Label1.Text = MyRand.Next(0, 60).ToString
-        Label3.Text = MyRand.Next(0, 60).ToString
+        ' Next(0, 6) excludes its upper bound, so each operand is 0 to 5.
+        Label1.Text = MyRand.Next(0, 6).ToString
+        Label3.Text = MyRand.Next(0, 6).ToString
         ' CDbl makes this a numeric sum before it is stored as text, so 12 and 5 give "17" rather
         ' than "125".
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)

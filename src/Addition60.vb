@@ -114,9 +114,9 @@ Public Class Addition60
         End If
 
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) * CDbl(Label3.Text)
-        ' Next(0, 10) gives 0 to 9, so each sum is between 0 and 18.
-        Label1.Text = MyRand.Next(0, 10).ToString
-        Label3.Text = MyRand.Next(0, 10).ToString
+        ' Next(0, 60) gives 0 to 59, so each sum is between 0 and 118.
+        Label1.Text = MyRand.Next(0, 60).ToString
+        Label3.Text = MyRand.Next(0, 60).ToString
 
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
 
@@ -130,8 +130,8 @@ Public Class Addition60
         Timer1.Start()
         ButtonNext.Enabled = True
         StartButton.Enabled = False
-        Label1.Text = MyRand.Next(0, 10).ToString
-        Label3.Text = MyRand.Next(0, 10).ToString
+        Label1.Text = MyRand.Next(0, 60).ToString
+        Label3.Text = MyRand.Next(0, 60).ToString
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
 
     End Sub
