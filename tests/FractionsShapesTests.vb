@@ -37,9 +37,6 @@ Public Class FractionsShapesTests
                    Assert.StartsWith("The radius of a circle", said(7))
                    Assert.StartsWith("The circumference of a circle", said(8))
                    Assert.StartsWith("This is a square it has 4 equal sides", said(9))
-                   ' No browser runs here: Process.Start with the product page throws under Mono.
-                   Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Ui.Click(Ui.Forms.SeptagonDescription.PictureBox6))
-                   Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Ui.Click(Ui.Forms.SeptagonDescription.LinkLabel2))
                End Sub)
     End Sub
 End Class

@@ -108,7 +108,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub BannerShowsItsPicturesInTurnAndTheLinksCallTheProductPages()
+    Public Sub BannerShowsItsPicturesInTurn()
         Ui.Run(Sub()
                    Dim m = Ui.Forms.MathsForAll
                    m.Show()
@@ -120,10 +120,19 @@ Public Class MenuTests
                    Assert.Equal({False, True, True}, shown())
                    Ui.Tick(m.Timer1)
                    Assert.Equal({True, True, True}, shown())
-                   ' No browser runs here: Process.Start with a web page throws under Mono.
-                   Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Ui.Click(m.PictureBox3))
-                   Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Ui.Click(m.LinkLabel2))
-                   Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Ui.Click(m.PictureBox6))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BuyNowOpensTheProductPageAndTheMenuStaysOpen()
+        Ui.Run(Sub()
+                   Dim m = Ui.Forms.MathsForAll
+                   m.Show()
+                   Ui.Click(m.LinkLabel2)
+                   Ui.Click(m.PictureBox3)
+                   Assert.Equal({"http://learning-downloads.example/EducationalDownloads/?product=education-for-life",
+                                 "http://www.rspca.org.uk/getinvolved/donate/online"}, Ui.Opened())
+                   Assert.True(m.Visible)
                End Sub)
     End Sub
 End Class

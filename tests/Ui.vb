@@ -50,9 +50,18 @@ Friend Module Ui
 
     ''' <summary>What the speech stand-in was asked to say, in order.</summary>
     Public Function Said() As List(Of String)
+        Return Printed("Speak: ")
+    End Function
+
+    ''' <summary>The addresses that the browser stand-in was asked to open, in order.</summary>
+    Public Function Opened() As List(Of String)
+        Return Printed("Open: ")
+    End Function
+
+    Private Function Printed(prefix As String) As List(Of String)
         Dim lines As New List(Of String)
         For Each line In output.ToString().Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
-            If line.StartsWith("Speak: ") Then lines.Add(line.Substring(7))
+            If line.StartsWith(prefix) Then lines.Add(line.Substring(prefix.Length))
         Next
         Return lines
     End Function
