@@ -151,6 +151,7 @@ Public Class Addition24
         Label12.Hide()
         Label13.Hide()
         StartButton.Enabled = True
+        ButtonNext.Enabled = False
         Timer1.Stop()
     End Sub
 End Class
