@@ -172,7 +172,7 @@ Partial Class Addition31
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(37, 42)
         Me.Label2.TabIndex = 52
-        Me.Label2.Text = "x"
+        Me.Label2.Text = "+"
         '
         'Label1
         '
