@@ -37,9 +37,11 @@ Public Class HighScore
         ' Button1 click moves to row 0.
         inc = -1
         ' Column 1 holds the name and column 2 the score, by the column order of SELECT *; an
-        ' empty table makes Rows(0) throw.
-        UserName.Text = ds.Tables("database1").Rows(0).Item(1)
-        UserScore.Text = ds.Tables("database1").Rows(0).Item(2)
+        ' empty table leaves both boxes as they are.
+        If MaxRows > 0 Then
+            UserName.Text = ds.Tables("database1").Rows(0).Item(1)
+            UserScore.Text = ds.Tables("database1").Rows(0).Item(2)
+        End If
         con.Close()
     End Sub
     Private Sub NavigateRecords()
@@ -96,10 +98,12 @@ Public Class HighScore
             dr("UserName") = UserName.Text
             dr("Score") = UserScore.Text
             ds.Tables("database1").Rows.Add(dr)
+            MaxRows = MaxRows + 1
             da.Update(ds, "database1")
             MsgBox("New user added to the Database")
             btnAddNew.Enabled = True
-            BtnUpdate.Enabled = btnDelete.Enabled < True
+            BtnUpdate.Enabled = True
+            btnDelete.Enabled = True
             con.Close()
         End If
     End Sub
@@ -108,8 +112,8 @@ Public Class HighScore
 
         Dim ocmd As OleDbCommandBuilder
         ocmd = New OleDbCommandBuilder(da)
-        ds.Tables("database1").Rows(inc).Item(1) = UserName.Text
-        ds.Tables("database1").Rows(inc).Item(2) = UserScore.Text
+        ds.Tables("database1").Rows(Math.Max(inc, 0)).Item(1) = UserName.Text
+        ds.Tables("database1").Rows(Math.Max(inc, 0)).Item(2) = UserScore.Text
         da.Update(ds, "database1")
         MsgBox("Data updated")
         con.Close()
@@ -122,12 +126,13 @@ Public Class HighScore
         End If
         Dim ocmd As OleDbCommandBuilder
         ocmd = New OleDbCommandBuilder(da)
-        ds.Tables("database1").Rows(inc).Delete()
+        ds.Tables("database1").Rows(Math.Max(inc, 0)).Delete()
         MaxRows = MaxRows - 1
         ' After the delete the display goes back to the first row.
         inc = 0
         da.Update(ds, "database1")
-        NavigateRecords()
+        ' Deleting the last row leaves nothing to show.
+        If MaxRows > 0 Then NavigateRecords()
         con.Close()
     End Sub
 
