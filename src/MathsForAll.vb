@@ -271,19 +271,24 @@ Public Class MathsForAll
 
         If TextBox1.Text = "2" Then
             PictureBox4.Show()
+            PictureBox4.BringToFront()
         End If
 
         If TextBox1.Text = "1" Then
             PictureBox5.Show()
+            PictureBox5.BringToFront()
         End If
         If TextBox1.Text = "0" Then
             PictureBox6.Show()
+            PictureBox6.BringToFront()
         End If
         If TextBox1.Text = "-1" Then
             PictureBox4.Show()
+            PictureBox4.BringToFront()
         End If
         If TextBox1.Text = "-2" Then
             PictureBox6.Show()
+            PictureBox6.BringToFront()
         End If
 
 
