@@ -110,7 +110,7 @@ Public Class Multiplication
     Private Sub Label15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label15.Click
         Dim speechText As String
         Dim speech = CreateObject("Sapi.Spvoice")
-        speechText = "Times tables up to fithteen"
+        speechText = "Times tables up to fifteen"
         speech.Speak(speechText)
         TimesTables15.Show()
     End Sub
