@@ -48,8 +48,8 @@ Public Class Timers
         ' subtracts one and writes it back, so "60" takes 60 ticks to reach "0". The assignment
         ' relies on Option Strict Off to turn the Double into text.
         TextBox1.Text = CDbl(TextBox1.Text) - CDbl("1")
-        ' The test compares text, so it only matches when the subtraction gives exactly 0.
-        If TextBox1.Text = "0" Then
+        ' The test parses the text, so it matches when the subtraction gives 0 or less.
+        If CDbl(TextBox1.Text) <= 0 Then
             TextBox1.Text = "0"
             ' Setting the hidden TextBox2 to "1" is the only thing that arms the alarm. It starts
             ' at "3", so Timer2 never starts before the first countdown ends.
@@ -65,9 +65,7 @@ Public Class Timers
         Dim r = CreateObject("Sapi.Spvoice")
         Dim s = "Reset"
         r.Speak(s)
-        ' Setting "0000" parses as 0. The boxes cleared below can still overwrite it through their
-        ' handlers.
-        TextBox1.Text = "0000"
+        Timer1.Stop()
         CheckBox1.Checked = False
         CheckBox2.Checked = False
         CheckBox3.Checked = False
@@ -88,6 +86,9 @@ Public Class Timers
         CheckBox18.Checked = False
         CheckBox19.Checked = False
         CheckBox20.Checked = False
+        ' Setting "0000" parses as 0. It is set after the boxes are cleared, so their handlers
+        ' cannot overwrite it.
+        TextBox1.Text = "0000"
         Button1.Enabled = True
     End Sub
 
