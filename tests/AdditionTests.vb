@@ -109,6 +109,10 @@ Public Class AdditionTests
                    Assert.False(level.Timer1.Enabled)
                    Assert.True(level.StartButton.Enabled)
                    Assert.False(level.ButtonNext.Enabled)
+                   Ui.Forms.Addition24.Show()
+                   Ui.Click(Ui.Forms.Addition24.StartButton)
+                   Ui.Click(Ui.Forms.Addition24.Button1)
+                   Assert.False(Ui.Forms.Addition24.ButtonNext.Enabled)
                End Sub)
     End Sub
 

@@ -27,6 +27,16 @@ Public Class MenuTests
                    Assert.False(t.CheckBox1.Checked)
                    Assert.True(t.Button1.Enabled)
                    Assert.Equal({"1 Minute timer", "Start", "Stop", "Start", "Time is up", "Reset"}, Ui.Said().GetRange(0, 6))
+                   t.CheckBox2.Checked = True
+                   Ui.Click(t.Button1)
+                   Ui.Tick(t.Timer1, 5)
+                   Ui.Click(t.Button3)
+                   Assert.Equal("0000", t.TextBox1.Text)
+                   Assert.False(t.Timer1.Enabled)
+                   Ui.Click(t.Button1)
+                   Ui.Tick(t.Timer1)
+                   Assert.Equal("0", t.TextBox1.Text)
+                   Assert.True(t.Timer2.Enabled)
                End Sub)
     End Sub
 
@@ -120,6 +130,9 @@ Public Class MenuTests
                    Assert.Equal({False, True, True}, shown())
                    Ui.Tick(m.Timer1)
                    Assert.Equal({True, True, True}, shown())
+                   Assert.Equal(0, m.Controls.GetChildIndex(m.PictureBox4))
+                   Ui.Tick(m.Timer1)
+                   Assert.Equal(0, m.Controls.GetChildIndex(m.PictureBox5))
                End Sub)
     End Sub
 

@@ -101,6 +101,10 @@ Public Class SpeedTestTests
                    table.UserScore.Text = "8"
                    Ui.Click(table.Commit)
                    Assert.Equal({"Time is up click on high scores :)", "New user added to the Database"}, Ui.Messages())
+                   Assert.True(table.BtnUpdate.Enabled)
+                   Assert.True(table.btnDelete.Enabled)
+                   Ui.Click(table.Button6)
+                   Assert.Equal("Ben", table.UserName.Text)
                End Sub)
         Ui.Run(Sub()
                    Dim table = OpenHighScore()
@@ -125,6 +129,18 @@ Public Class SpeedTestTests
                    Dim table = OpenHighScore()
                    Ui.Click(table.Button6)
                    Assert.Equal("Champion", table.UserName.Text)
+               End Sub)
+        Ui.Run(Sub()
+                   Dim table = OpenHighScore()
+                   table.UserScore.Text = "12"
+                   Ui.Click(table.BtnUpdate)
+                   Ui.Answer = DialogResult.Yes
+                   Ui.Click(table.btnDelete)
+                   Assert.Equal({"Data updated", "Do you really want to Delete this Record?"}, Ui.Messages())
+               End Sub)
+        Ui.Run(Sub()
+                   Dim table = OpenHighScore()
+                   Assert.Equal("", table.UserName.Text)
                End Sub)
     End Sub
 
