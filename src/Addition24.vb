@@ -108,8 +108,8 @@ Public Class Addition24
         End If
         CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
         ' Next excludes its upper bound, so each number is 0 to 23 and the correct sum is 0 to 46.
-        Label1.Text = MyRand.Next((0 + (0)), 0 + (24)).ToString
-        Label3.Text = MyRand.Next((0 + (0)), 0 + (24)).ToString
+        Label1.Text = MyRand.Next(0, 24).ToString
+        Label3.Text = MyRand.Next(0, 24).ToString
         ' For example, 7 and 15 give "22", which is the text the typed answer must match.
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
 
@@ -133,8 +133,8 @@ Public Class Addition24
         Timer1.Start()
         ButtonNext.Enabled = True
         StartButton.Enabled = False
-        Label1.Text = MyRand.Next((0 + (0)), 0 + (24)).ToString
-        Label3.Text = MyRand.Next((0 + (0)), 0 + (24)).ToString
+        Label1.Text = MyRand.Next(0, 24).ToString
+        Label3.Text = MyRand.Next(0, 24).ToString
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
     End Sub
 
