@@ -134,9 +134,9 @@ Public Class Addition26
     ''' Reset restores the designer start values but sets no question; Start must be clicked again.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        IAmScore.Text = CStr("0")
-        IncorrectAnswers.Text = CStr("0")
-        TimerTextBox1.Text = CStr("90")
+        IAmScore.Text = "0"
+        IncorrectAnswers.Text = "0"
+        TimerTextBox1.Text = "90"
         Label9.Hide()
         Label10.Hide()
         Label11.Hide()

@@ -47,7 +47,7 @@ Public Class Timers
         ' TextBox1 is the only store of the remaining seconds. Each one-second tick parses it,
         ' subtracts one and writes it back, so "60" takes 60 ticks to reach "0". The assignment
         ' relies on Option Strict Off to turn the Double into text.
-        TextBox1.Text = CDbl(TextBox1.Text) - CDbl("1")
+        TextBox1.Text = CDbl(TextBox1.Text) - 1
         ' The test parses the text, so it matches when the subtraction gives 0 or less.
         If CDbl(TextBox1.Text) <= 0 Then
             TextBox1.Text = "0"
@@ -264,7 +264,7 @@ Public Class Timers
     ''' tick takes TextBox2 from "1" to "0" and fires the alarm.
     ''' </summary>
     Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
-        TextBox2.Text = CDbl(TextBox2.Text) - CDbl("1")
+        TextBox2.Text = CDbl(TextBox2.Text) - 1
         If TextBox2.Text = "0" Then
             Timer2.Stop()
             Dim r = CreateObject("Sapi.Spvoice")
