@@ -84,7 +84,7 @@ Public Class HighScore
         con.Close()
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Commit.Click
+    Private Sub Commit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Commit.Click
 
 
         ' A new row is only added once a row has been stepped to.
@@ -108,7 +108,7 @@ Public Class HighScore
         End If
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdate.Click
+    Private Sub BtnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdate.Click
 
         Dim ocmd As OleDbCommandBuilder
         ocmd = New OleDbCommandBuilder(da)

@@ -5,7 +5,7 @@ Public Class Level2_40
     Dim MyRand As New Random 'creates a new random seed
     Dim Random As Integer ' calls random variable
 
-    Private Sub Level1_40_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Level2_40_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         If Not Login.txtUserName.Text = "" Then

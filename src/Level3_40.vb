@@ -3,7 +3,7 @@ Public Class Level3_40
     Dim MyRand As New Random
     Dim Random As Integer
 
-    Private Sub Level1_40_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Level3_40_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Login.txtUserName.Text <> "" Then
             UserNameLoggedInLabel.Text = Login.txtUserName.Text
         End If

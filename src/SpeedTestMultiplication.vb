@@ -86,7 +86,7 @@ Public Class SpeedTestMultiplication
     End Sub
 
     ' form open load open
-    Private Sub TimesTables12_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub SpeedTestMultiplication_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         HighScoresButton.Enabled = False
 
         ' With an empty user name, the label keeps its designer text.
@@ -136,7 +136,7 @@ Public Class SpeedTestMultiplication
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ResetButton.Click
+    Private Sub ResetButton_Click(sender As Object, e As EventArgs) Handles ResetButton.Click
         ' resets the test for new test
 
         StartButton.Enabled = True   ' re enables start button to begin a new test
@@ -159,7 +159,7 @@ Public Class SpeedTestMultiplication
 
     End Sub
 
-    Private Sub Button1_Click_2(sender As Object, e As EventArgs) Handles HighScoresButton.Click          ' High Scores
+    Private Sub HighScoresButton_Click(sender As Object, e As EventArgs) Handles HighScoresButton.Click          ' High Scores
         HighScore.Show()
         IAmScore.Text = IAmScore.Text
 

@@ -34,7 +34,7 @@ Public Class TimesTable4
         CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
 
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TimesTable4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Not Login.txtUserName.Text = "" Then
             UserNameLoggedInLabel.Text = Login.txtUserName.Text
         End If
