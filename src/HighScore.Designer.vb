@@ -29,9 +29,9 @@ Partial Class HighScore
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.Button6 = New System.Windows.Forms.Button()
-        Me.btnFirst = New System.Windows.Forms.Button()
-        Me.btnPrevious = New System.Windows.Forms.Button()
         Me.btnNext = New System.Windows.Forms.Button()
+        Me.btnPrevious = New System.Windows.Forms.Button()
+        Me.btnFirst = New System.Windows.Forms.Button()
         Me.UserScore = New System.Windows.Forms.TextBox()
         Me.UserName = New System.Windows.Forms.TextBox()
         Me.btnDelete = New System.Windows.Forms.Button()
@@ -105,15 +105,15 @@ Partial Class HighScore
         Me.Button6.UseVisualStyleBackColor = True
         Me.Button6.Visible = False
         '
-        'btnFirst
+        'btnNext
         '
-        Me.btnFirst.Location = New System.Drawing.Point(108, 339)
-        Me.btnFirst.Name = "btnFirst"
-        Me.btnFirst.Size = New System.Drawing.Size(35, 23)
-        Me.btnFirst.TabIndex = 135
-        Me.btnFirst.Text = ">"
-        Me.btnFirst.UseVisualStyleBackColor = True
-        Me.btnFirst.Visible = False
+        Me.btnNext.Location = New System.Drawing.Point(108, 339)
+        Me.btnNext.Name = "btnNext"
+        Me.btnNext.Size = New System.Drawing.Size(35, 23)
+        Me.btnNext.TabIndex = 135
+        Me.btnNext.Text = ">"
+        Me.btnNext.UseVisualStyleBackColor = True
+        Me.btnNext.Visible = False
         '
         'btnPrevious
         '
@@ -125,16 +125,16 @@ Partial Class HighScore
         Me.btnPrevious.UseVisualStyleBackColor = True
         Me.btnPrevious.Visible = False
         '
-        'btnNext
+        'btnFirst
         '
-        Me.btnNext.Enabled = False
-        Me.btnNext.Location = New System.Drawing.Point(26, 339)
-        Me.btnNext.Name = "btnNext"
-        Me.btnNext.Size = New System.Drawing.Size(35, 23)
-        Me.btnNext.TabIndex = 133
-        Me.btnNext.Text = "<<"
-        Me.btnNext.UseVisualStyleBackColor = True
-        Me.btnNext.Visible = False
+        Me.btnFirst.Enabled = False
+        Me.btnFirst.Location = New System.Drawing.Point(26, 339)
+        Me.btnFirst.Name = "btnFirst"
+        Me.btnFirst.Size = New System.Drawing.Size(35, 23)
+        Me.btnFirst.TabIndex = 133
+        Me.btnFirst.Text = "<<"
+        Me.btnFirst.UseVisualStyleBackColor = True
+        Me.btnFirst.Visible = False
         '
         'UserScore
         '
@@ -250,9 +250,9 @@ Partial Class HighScore
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.Button6)
-        Me.Controls.Add(Me.btnFirst)
-        Me.Controls.Add(Me.btnPrevious)
         Me.Controls.Add(Me.btnNext)
+        Me.Controls.Add(Me.btnPrevious)
+        Me.Controls.Add(Me.btnFirst)
         Me.Controls.Add(Me.UserScore)
         Me.Controls.Add(Me.UserName)
         Me.Controls.Add(Me.Label3)
@@ -271,9 +271,9 @@ Partial Class HighScore
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Button6 As System.Windows.Forms.Button
-    Friend WithEvents btnFirst As System.Windows.Forms.Button
-    Friend WithEvents btnPrevious As System.Windows.Forms.Button
     Friend WithEvents btnNext As System.Windows.Forms.Button
+    Friend WithEvents btnPrevious As System.Windows.Forms.Button
+    Friend WithEvents btnFirst As System.Windows.Forms.Button
     Friend WithEvents UserScore As System.Windows.Forms.TextBox
     Friend WithEvents UserName As System.Windows.Forms.TextBox
     Friend WithEvents btnDelete As System.Windows.Forms.Button

@@ -58,7 +58,7 @@ Public Class HighScore
         End If
     End Sub
 
-    Private Sub btnFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirst.Click
+    Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
         ' Steps one row forward and stops at the last row.
         If inc <> MaxRows - 1 Then
             inc = inc + 1

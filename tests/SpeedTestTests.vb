@@ -95,7 +95,7 @@ Public Class SpeedTestTests
                    Assert.Equal("10", table.UserScore.Text)
                    Assert.Equal("Anna", table.UserNameLoggedInLabel.Text)
                    Assert.Equal("2", table.YourScore.Text)
-                   Ui.Click(table.btnFirst)
+                   Ui.Click(table.btnNext)
                    Ui.Click(table.btnAddNew)
                    table.UserName.Text = "Ben"
                    table.UserScore.Text = "8"
@@ -148,7 +148,7 @@ Public Class SpeedTestTests
     Public Sub RecordButtonsStopAtTheFirstAndLastRows()
         Ui.Run(Sub()
                    Dim table = OpenHighScore()
-                   Ui.Click(table.btnFirst)
+                   Ui.Click(table.btnNext)
                    Ui.Click(table.btnAddNew)
                    table.UserName.Text = "Ben"
                    table.UserScore.Text = "8"
@@ -157,11 +157,11 @@ Public Class SpeedTestTests
         Ui.Run(Sub()
                    Dim table = OpenHighScore()
                    Ui.Click(table.btnPrevious)
-                   Ui.Click(table.btnFirst)
+                   Ui.Click(table.btnNext)
                    Assert.Equal("Champion", table.UserName.Text)
-                   Ui.Click(table.btnFirst)
+                   Ui.Click(table.btnNext)
                    Assert.Equal("Ben", table.UserName.Text)
-                   Ui.Click(table.btnFirst)
+                   Ui.Click(table.btnNext)
                    Assert.Equal("Ben", table.UserName.Text)
                    Ui.Click(table.btnPrevious)
                    Assert.Equal("Champion", table.UserName.Text)
@@ -175,7 +175,7 @@ Public Class SpeedTestTests
     Public Sub AnsweringNoToDeleteKeepsTheRecord()
         Ui.Run(Sub()
                    Dim table = OpenHighScore()
-                   Ui.Click(table.btnFirst)
+                   Ui.Click(table.btnNext)
                    Ui.Answer = DialogResult.No
                    Ui.Click(table.btnDelete)
                    Assert.Equal({"Do you really want to Delete this Record?", "Operation Cancelled"}, Ui.Messages())
