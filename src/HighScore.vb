@@ -87,25 +87,22 @@ Public Class HighScore
     Private Sub Commit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Commit.Click
 
 
-        ' A new row is only added once a row has been stepped to.
-        If inc <> -1 Then
-            Dim ocb As OleDbCommandBuilder
-            ' Building the command builder on da lets da.Update create the insert, update and
-            ' delete commands; the SELECT needs a primary key for update and delete.
-            ocb = New OleDbCommandBuilder(da)
-            Dim dr As DataRow
-            dr = ds.Tables("database1").NewRow
-            dr("UserName") = UserName.Text
-            dr("Score") = UserScore.Text
-            ds.Tables("database1").Rows.Add(dr)
-            MaxRows = MaxRows + 1
-            da.Update(ds, "database1")
-            MsgBox("New user added to the Database")
-            btnAddNew.Enabled = True
-            BtnUpdate.Enabled = True
-            btnDelete.Enabled = True
-            con.Close()
-        End If
+        Dim ocb As OleDbCommandBuilder
+        ' Building the command builder on da lets da.Update create the insert, update and
+        ' delete commands; the SELECT needs a primary key for update and delete.
+        ocb = New OleDbCommandBuilder(da)
+        Dim dr As DataRow
+        dr = ds.Tables("database1").NewRow
+        dr("UserName") = UserName.Text
+        dr("Score") = UserScore.Text
+        ds.Tables("database1").Rows.Add(dr)
+        MaxRows = MaxRows + 1
+        da.Update(ds, "database1")
+        MsgBox("New user added to the Database")
+        btnAddNew.Enabled = True
+        BtnUpdate.Enabled = True
+        btnDelete.Enabled = True
+        con.Close()
     End Sub
 
     Private Sub BtnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdate.Click

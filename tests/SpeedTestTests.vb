@@ -141,6 +141,14 @@ Public Class SpeedTestTests
         Ui.Run(Sub()
                    Dim table = OpenHighScore()
                    Assert.Equal("", table.UserName.Text)
+                   Ui.Click(table.btnAddNew)
+                   table.UserName.Text = "Cy"
+                   table.UserScore.Text = "7"
+                   Ui.Click(table.Commit)
+                   Assert.Equal({"New user added to the Database"}, Ui.Messages())
+               End Sub)
+        Ui.Run(Sub()
+                   Assert.Equal("Cy", OpenHighScore().UserName.Text)
                End Sub)
     End Sub
 
